@@ -2,6 +2,8 @@
 ' from its shipped schema in the folder named on the command line, runs each job once on small
 ' data of its own and prints what came back.
 Imports SignWriterStudio.Settings.SettingsDataSetTableAdapters
+Imports SignWriterStudio.UI
+Imports SignWriterStudio.UI.swsuiDataSetTableAdapters
 
 Module Program
 
@@ -14,6 +16,8 @@ Module Program
         Directory.SetCurrentDirectory(args(0))
         MakeDatabase("Settings.dat", "Settings.sql")
         RunSettings()
+        MakeDatabase("swsui.dat", "swsui.sql")
+        RunUI()
         Return 0
     End Function
 
@@ -49,6 +53,42 @@ Module Program
             For Each sym As SettingsDataSet.FavSymbolsRow In favSymbols.GetDataByFavId(CInt(fav.IDFavorites))
                 Console.WriteLine("J3   symbol {0} at {1},{2} z {3} size {4}", sym.sym_code, sym.x, sym.y, sym.z, sym.size)
             Next
+        Next
+    End Sub
+
+    ' J4 to J6: two groups with their items, translations in two cultures, a picture.
+    Sub RunUI()
+        Dim groups As New UIGroupsTableAdapter()
+        groups.Insert(1, "Menu", Guid.NewGuid().ToString("B"), Date.Now)
+        groups.Insert(2, "Toolbar", Nothing, Nothing)
+        Dim items As New UIItemsTableAdapter()
+        items.Insert(10, 1, "File", Nothing, Nothing)
+        items.Insert(11, 1, "Edit", Nothing, Nothing)
+        items.Insert(20, 2, "Zoom", Nothing, Nothing)
+        Dim translations As New UITranslationsTableAdapter()
+        translations.Insert(1, 10, 1, "menu", "File", Nothing, Nothing)
+        translations.Insert(2, 11, 1, "menu", "Edit", Nothing, Nothing)
+        translations.Insert(3, 10, 2, "menu", "Fichier", Nothing, Nothing)
+        translations.Insert(4, 20, 1, "toolbar", "Zoom", Nothing, Nothing)
+        translations.Update(11, 1, "menu", "Edit...", Nothing, Nothing, 2, 11, 1, "menu", "Edit", Nothing, Nothing)
+        translations.Delete(3, 10, 2, "menu", "Fichier", Nothing, Nothing)
+        For Each t As swsuiDataSet.UITranslationsRow In translations.GetDataByGroup("Menu", 1)
+            Console.WriteLine("J4 group Menu, culture 1: item {0} '{1}'", t.IDUIItem, t.UITranslation)
+        Next
+
+        Dim ds As New swsuiDataSet()
+        groups.Fill(ds.UIGroups)
+        items.Fill(ds.UIItems)
+        For Each item As swsuiDataSet.UIItemsRow In ds.UIItems
+            Console.WriteLine("J5 item {0} '{1}' in group '{2}'", item.IdUIItem, item.UIItem, item.UIGroupsRow.UIGroup)
+        Next
+
+        Dim pictures As New UIPicturesTableAdapter()
+        pictures.Insert(1, 20, "Zoom", 5, New Byte() {137, 80, 78, 71}, Nothing, Nothing)
+        ds.UISignLanguages.AddUISignLanguagesRow(5, "American Sign Language", "ASL", "United States", "ase", "ASL", True, Nothing, Nothing)
+        pictures.Fill(ds.UIPictures)
+        For Each picture As swsuiDataSet.UIPicturesRow In ds.UIPictures
+            Console.WriteLine("J6 picture {0} of {1} bytes: item '{2}' in group '{3}', sign language {4}", picture.IdUIPictures, picture.UIPicture.Length, picture.UIItemsRow.UIItem, picture.UIItemsRow.UIGroupsRow.UIGroup, picture.UISignLanguagesRow.ISO6393)
         Next
     End Sub
 

@@ -2,6 +2,8 @@
 ' from its shipped schema in the folder named on the command line, runs each job once on small
 ' data of its own and prints what came back.
 Imports SignWriterStudio.Settings.SettingsDataSetTableAdapters
+Imports SignWriterStudio.SymbolCache
+Imports SignWriterStudio.SymbolCache.ISWA2010DataSetTableAdapters
 Imports SignWriterStudio.UI
 Imports SignWriterStudio.UI.swsuiDataSetTableAdapters
 
@@ -18,6 +20,8 @@ Module Program
         RunSettings()
         MakeDatabase("swsui.dat", "swsui.sql")
         RunUI()
+        MakeDatabase("ISWA2010.dat", "ISWA2010.sql")
+        RunSymbolCache()
         Return 0
     End Function
 
@@ -90,6 +94,51 @@ Module Program
         For Each picture As swsuiDataSet.UIPicturesRow In ds.UIPictures
             Console.WriteLine("J6 picture {0} of {1} bytes: item '{2}' in group '{3}', sign language {4}", picture.IdUIPictures, picture.UIPicture.Length, picture.UIItemsRow.UIItem, picture.UIItemsRow.UIGroupsRow.UIGroup, picture.UISignLanguagesRow.ISO6393)
         Next
+    End Sub
+
+    ' J7 to J9: a few symbols of the example's own, looked up by id and by code; a classification
+    ' row; the version.
+    Sub RunSymbolCache()
+        AddSymbol(257, "01-01-001-01-02-01", 1, 1, 256, 1, 1, 2, 1, 6, 16, "Index")
+        AddSymbol(256, "01-01-001-01-01-01", 1, 1, 256, 1, 1, 1, 1, 6, 16, "Index")
+        AddSymbol(300, "02-02-001-01-01-01", 2, 2, 300, 1, 1, 1, 1, 4, -8, "Finger movement")
+        Dim cache As New cacheTableAdapter()
+        For Each s As ISWA2010DataSet.cacheRow In cache.GetDataByID("02-02-001-01-01-01")
+            Console.WriteLine("J7 by id {0}: code {1} '{2}' category {3} group {4}, fills {5}, rotations {6}", s.sym_id, s.sym_code, s.bs_name, s.sg_cat_num, s.sg_grp_num, s.bs_fills, s.bs_rots)
+        Next
+        For Each s As ISWA2010DataSet.cacheRow In cache.GetDataByCode(257)
+            Console.WriteLine("J7 by code {0}: id {1} '{2}' fill {3} rotation {4}, fills {5}, rotations {6}", s.sym_code, s.sym_id, s.bs_name, s.sym_fill, s.sym_rot, s.bs_fills, s.bs_rots)
+        Next
+        Console.WriteLine("J7 base name of 300: '{0}', its PNG has {1} bytes; all symbols: {2}", cache.QueryBasenameByCode(300), cache.QueryPngByCode(300).Length, cache.GetDataByLoadAllSymbols().Count)
+        Dim fingers As New actionfingerTableAdapter()
+        fingers.Insert(1, "Flick", Nothing, 1)
+        fingers.Update("Flick open", Nothing, 1, 1, "Flick", Nothing, 1)
+        Console.WriteLine("J8 action finger: '{0}'", fingers.GetData()(0).ActionFingerName)
+        Dim version As New versionTableAdapter()
+        version.Insert(1, 1, 0, "ISWA2010", "SQLite")
+        Dim v = version.GetData()(0)
+        Console.WriteLine("J9 symbol database version {0}.{1} ({2})", v.Major, v.Minor, v.DatabaseName)
+    End Sub
+
+    ' The symbol tables have no adapters, so the example writes its symbols directly.
+    Sub AddSymbol(ByVal code As Integer, ByVal id As String, ByVal category As Integer, ByVal group As Integer, ByVal baseCode As Integer, ByVal baseNum As Integer, ByVal variation As Integer, ByVal fill As Integer, ByVal rotation As Integer, ByVal fills As Integer, ByVal rotations As Integer, ByVal baseName As String)
+        Dim groupCode As Integer = category * 100 + group
+        Using conn As New System.Data.SQLite.SQLiteConnection("data source=ISWA2010.dat")
+            conn.Open()
+            Run(conn, "INSERT OR IGNORE INTO category (IDCategory) VALUES (@p0)", category)
+            Run(conn, "INSERT OR IGNORE INTO symbolgroup (sg_code, sg_sym_code, sg_cat_num, sg_grp_num) VALUES (@p0, @p1, @p2, @p3)", groupCode, code, category, group)
+            Run(conn, "INSERT OR IGNORE INTO basesymbol (bs_code, bs_sym_code, bs_sg_code, bs_bas_num, bs_var_num, bs_fills, bs_rots, bs_name) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)", baseCode, code, groupCode, baseNum, variation, fills, rotations, baseName)
+            Run(conn, "INSERT INTO symbol (sym_code, sym_id, sym_fill, sym_rot, sym_bs_code, sym_sg_code, sym_png) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6)", code, id, fill, rotation, baseCode, groupCode, New Byte() {137, 80, 78, 71})
+        End Using
+    End Sub
+
+    Sub Run(ByVal conn As System.Data.SQLite.SQLiteConnection, ByVal sql As String, ByVal ParamArray values As Object())
+        Using cmd As New System.Data.SQLite.SQLiteCommand(sql, conn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
     End Sub
 
 End Module

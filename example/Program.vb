@@ -1,6 +1,8 @@
 ' The example: plays the part of the editor that loads these assemblies. It makes each database
 ' from its shipped schema in the folder named on the command line, runs each job once on small
 ' data of its own and prints what came back.
+Imports SignWriterStudio.Database.Dictionary
+Imports SignWriterStudio.Database.Dictionary.DictionaryDataSetTableAdapters
 Imports SignWriterStudio.Settings.SettingsDataSetTableAdapters
 Imports SignWriterStudio.SymbolCache
 Imports SignWriterStudio.SymbolCache.ISWA2010DataSetTableAdapters
@@ -22,6 +24,8 @@ Module Program
         RunUI()
         MakeDatabase("ISWA2010.dat", "ISWA2010.sql")
         RunSymbolCache()
+        MakeDatabase("test1.dat", "Dictionary.sql")
+        RunDictionary()
         Return 0
     End Function
 
@@ -114,10 +118,62 @@ Module Program
         fingers.Insert(1, "Flick", Nothing, 1)
         fingers.Update("Flick open", Nothing, 1, 1, "Flick", Nothing, 1)
         Console.WriteLine("J8 action finger: '{0}'", fingers.GetData()(0).ActionFingerName)
-        Dim version As New versionTableAdapter()
+        Dim version As New ISWA2010DataSetTableAdapters.versionTableAdapter()
         version.Insert(1, 1, 0, "ISWA2010", "SQLite")
         Dim v = version.GetData()(0)
         Console.WriteLine("J9 symbol database version {0}.{1} ({2})", v.Major, v.Minor, v.DatabaseName)
+    End Sub
+
+    ' J10 to J20: an entry with two glosses, a frame with its symbols and sequence, found again by
+    ' one of its glosses; a sign list with a subtitle holding the entry; the version.
+    Sub RunDictionary()
+        Dim entry As Long
+        Using conn As New System.Data.SQLite.SQLiteConnection("data source=test1.dat")
+            conn.Open()
+            ' The Dictionary table has no adapter, so the entry itself is written directly.
+            Using cmd As New System.Data.SQLite.SQLiteCommand("INSERT INTO Dictionary (IDSignLanguage, Sorting) VALUES (@sl, @sorting); SELECT last_insert_rowid();", conn)
+                cmd.Parameters.AddWithValue("@sl", 1)
+                cmd.Parameters.AddWithValue("@sorting", "house")
+                entry = CLng(cmd.ExecuteScalar())
+            End Using
+        End Using
+        Dim glosses As New DictionaryGlossTableAdapter()
+        glosses.InsertGetID(entry, 1, "house", "house,home")
+        glosses.InsertQuery(entry, 2, "maison", Nothing)
+        Dim frames As New FrameTableAdapter()
+        Dim frame As Long = CLng(frames.InsertGetId(entry, 0, 0, 0, 100, 120))
+        Dim symbols As New SignSymbolsTableAdapter()
+        symbols.InsertQuery(frame, 256, 40, 50, 1, 0, 0, 0, 1)
+        symbols.InsertQuery(frame, 300, 60, 80, 2, 0, 0, 0, 1)
+        Dim sequence As New SignSequenceTableAdapter()
+        sequence.InsertQuery(frame, 256, 1)
+        Call New PuddleTextTableAdapter().InsertQuery(entry, "house")
+
+        For Each sign As DictionaryDataSet.SignsbyGlossesUnilingualRow In New SignsbyGlossesUnilingualTableAdapter().GetData(1, 1, "%home%")
+            Console.WriteLine("J15 found entry {0} by gloss 'home': {1} ({2})", sign.IDDictionary, sign.gloss1, sign.glosses1)
+            For Each f As DictionaryDataSet.FrameRow In frames.GetDataByIDDictionary(sign.IDDictionary)
+                For Each sym As DictionaryDataSet.SignSymbolsRow In symbols.GetDataByIDFrame(f.IDFrame)
+                    Console.WriteLine("J12   frame {0} symbol {1} at {2},{3}", f.FrameIndex, sym.code, sym.x, sym.y)
+                Next
+            Next
+        Next
+        For Each sign As DictionaryDataSet.SignsbyGlossesBilingualRow In New SignsbyGlossesBilingualTableAdapter().GetDataByAll(1, 1, 2)
+            Console.WriteLine("J16 entry {0}: '{1}' / '{2}'", sign.IDDictionary, sign.gloss1, sign.gloss2)
+        Next
+
+        Dim lists As New SignListTableAdapter()
+        lists.InsertSignList("Home")
+        Dim list As Long = lists.GetData()(0).IDSignList
+        Dim subTitles As New SignListSubTitlesTableAdapter()
+        subTitles.InsertNewSubTitle(list, "Buildings", 1, Date.Now)
+        Dim subTitle As Long = CLng(subTitles.GetIdFromRank(list, 1))
+        Dim signs As New SigninSignListSubTitlesTableAdapter()
+        signs.InsertQuery(subTitle, entry, Guid.NewGuid(), Date.Now)
+        signs.SetNewSigninSubTitle(signs.GetDataBySubTitle(subTitle)(0).IDSigninSignListSubTitle)
+        Console.WriteLine("J19 list '{0}', subtitle '{1}': {2} sign(s), {3} new", lists.GetSignListName(list), subTitles.GetSubTitleName(subTitle), signs.GetDataBySubTitle(subTitle).Count, signs.GetDataByIDSignListSubTitleNewOnly(subTitle).Count)
+        Dim version As New DictionaryDataSetTableAdapters.VersionTableAdapter()
+        version.Insert(1, 2, 0, "Dictionary", "SQLite")
+        Console.WriteLine("J20 dictionary database version {0}.{1}", version.GetData()(0).Major, version.GetData()(0).Minor)
     End Sub
 
     ' The symbol tables have no adapters, so the example writes its symbols directly.

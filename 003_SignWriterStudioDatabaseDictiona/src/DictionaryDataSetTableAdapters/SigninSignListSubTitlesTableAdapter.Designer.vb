@@ -516,7 +516,7 @@ Namespace DictionaryDataSetTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE       SignsinSignListSubTitle"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SET     "& _ 
+            Me._commandCollection(1).CommandText = "UPDATE       SigninSignListSubTitles"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SET     "& _ 
                 "           isNewSign = 0"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (IDSignListSubTitle = @IDSignListS"& _ 
                 "ubTitle)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -529,12 +529,12 @@ Namespace DictionaryDataSetTableAdapters
             Me._commandCollection(1).Parameters.Add(param)
             Me._commandCollection(2) = New Global.System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "SELECT     [GUID], IDDictionary, IDSignListSubTitle, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"  "& _ 
-                "                    IDSignsinSignListSubTitle, LastModified, isImportant, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"    "& _ 
+            Me._commandCollection(2).CommandText = "SELECT     [GUID], SigninSignListSubTitles.IDDictionary, IDSignListSubTitle, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"  "& _ 
+                "                    IDSigninSignListSubTitle, LastModified, isImportant, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"    "& _ 
                 "                  isNewSign, GlossTable.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM         (SigninSignListSub"& _ 
                 "Titles INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                          (SELECT     *"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"   "& _ 
-                "                         FROM          SignBilingual) GlossTable ON IDDictionary ="& _ 
-                " GlossTable.IDDictionary)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     (IDSignListSubTitle = ?)"
+                "                         FROM          SignsBilingual) GlossTable ON SigninSignListSubTitles.IDDictionary ="& _ 
+                " GlossTable.IDDictionary)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     (IDSignListSubTitle = @Param2)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SQLite.SQLiteParameter()
             param.ParameterName = "@Param2"
@@ -545,11 +545,11 @@ Namespace DictionaryDataSetTableAdapters
             Me._commandCollection(2).Parameters.Add(param)
             Me._commandCollection(3) = New Global.System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(3).Connection = Me.Connection
-            Me._commandCollection(3).CommandText = "SELECT        GUID, IDDictionary, IDSignListSubTitle, IDSignsinSignListSubT"& _ 
+            Me._commandCollection(3).CommandText = "SELECT        GUID, SigninSignListSubTitles.IDDictionary, IDSignListSubTitle, IDSigninSignListSubT"& _ 
                 "itle, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         LastModified, isImportant, isN"& _ 
                 "ewSign, GlossTable.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            SigninSignListSubTitles INN"& _ 
                 "ER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                             (SELECT        *"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"       "& _ 
-                "                        FROM            SignsBilingual) GlossTable ON IDDictiona"& _ 
+                "                        FROM            SignsBilingual) GlossTable ON SigninSignListSubTitles.IDDictiona"& _ 
                 "ry = GlossTable.IDDictionary"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (IDSignListSubTitle = @I"& _ 
                 "DSignListSubTitle) AND (isImportant = - 1)"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
@@ -563,7 +563,7 @@ Namespace DictionaryDataSetTableAdapters
             Me._commandCollection(4) = New Global.System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(4).Connection = Me.Connection
             Me._commandCollection(4).CommandText = "SELECT        SigninSignListSubTitles.GUID, SigninSignListSubTitles.IDDic"& _ 
-                "tionary, SigninSignListSubTitles.IDSignListSubTitle, IDSignsinSignListSubTitle, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Si"& _ 
+                "tionary, SigninSignListSubTitles.IDSignListSubTitle, IDSigninSignListSubTitle, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Si"& _ 
                 "gninSignListSubTitles.LastModified, SigninSignListSubTitles.isImportant, SigninS"& _ 
                 "ignListSubTitles.isNewSign, GlossTable.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            SigninSignListSubTitles INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                          "& _ 
                 "   (SELECT        *"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                               FROM            S"& _ 
@@ -581,11 +581,11 @@ Namespace DictionaryDataSetTableAdapters
             Me._commandCollection(4).Parameters.Add(param)
             Me._commandCollection(5) = New Global.System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(5).Connection = Me.Connection
-            Me._commandCollection(5).CommandText = "SELECT        GUID, IDDictionary, IDSignListSubTitle, IDSignsinSignListSubT"& _ 
+            Me._commandCollection(5).CommandText = "SELECT        GUID, SigninSignListSubTitles.IDDictionary, IDSignListSubTitle, IDSigninSignListSubT"& _ 
                 "itle, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         LastModified, isImportant, isN"& _ 
                 "ewSign, GlossTable.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            SigninSignListSubTitles INN"& _ 
                 "ER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                             (SELECT        *"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"       "& _ 
-                "                        FROM            SignsBilingual) GlossTable ON IDDictiona"& _ 
+                "                        FROM            SignsBilingual) GlossTable ON SigninSignListSubTitles.IDDictiona"& _ 
                 "ry = GlossTable.IDDictionary"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (IDSignListSubTitle = @I"& _ 
                 "DSignListSubTitle)  AND (isNewSign = - 1)"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
@@ -675,7 +675,7 @@ Namespace DictionaryDataSetTableAdapters
             param = New Global.System.Data.SQLite.SQLiteParameter()
             param.ParameterName = "@GUID"
             param.DbType = Global.System.Data.DbType.[Object]
-            param.DbType = Global.System.Data.DbType.Currency
+            param.DbType = Global.System.Data.DbType.Guid
             param.Size = 16
             param.SourceColumn = "GUID"
             Me._commandCollection(10).Parameters.Add(param)

@@ -4,6 +4,7 @@
 Imports SignWriterStudio.Database.Dictionary
 Imports SignWriterStudio.Database.Dictionary.DictionaryDataSetTableAdapters
 Imports SignWriterStudio.Settings.SettingsDataSetTableAdapters
+Imports SignWriterStudio.SWEditor
 Imports SignWriterStudio.SymbolCache
 Imports SignWriterStudio.SymbolCache.ISWA2010DataSetTableAdapters
 Imports SignWriterStudio.UI
@@ -24,6 +25,7 @@ Module Program
         RunUI()
         MakeDatabase("ISWA2010.dat", "ISWA2010.sql")
         RunSymbolCache()
+        RunSWEditor()
         MakeDatabase("test1.dat", "Dictionary.sql")
         RunDictionary()
         Return 0
@@ -122,6 +124,18 @@ Module Program
         version.Insert(1, 1, 0, "ISWA2010", "SQLite")
         Dim v = version.GetData()(0)
         Console.WriteLine("J9 symbol database version {0}.{1} ({2})", v.Major, v.Minor, v.DatabaseName)
+    End Sub
+
+    ' J21: a tree of three symbol ids from the symbol database; the category 1 symbol is dropped.
+    Sub RunSWEditor()
+        AddSymbol(310, "02-09-001-01-01-01", 2, 9, 310, 1, 1, 1, 1, 6, 16, "Floor plane")
+        Dim tree As New System.Windows.Forms.TreeView()
+        Dim root = tree.Nodes.Add("02-02-001-01-01-01", "Finger movement")
+        root.Nodes.Add("01-01-001-01-02-01", "Index")
+        tree.Nodes.Add("02-09-001-01-01-01", "Floor plane")
+        For Each r As DeglossResult In New DeglossChoosers().GetDeglossed(tree)
+            Console.WriteLine("J21 {0} code {1} base {2}: arrow {3}, wall plane {4}/{5}, floor plane {6}/{7}, flip {8}, VP3/VP7 {9}", r.ID, r.Code, r.BS_Code, r.UseArrowChooser, r.ShowWallPlane, r.ShowWallPlaneImage, r.ShowFloorPlane, r.ShowFloorPlaneImage, r.ShowFlip, r.ShowVP3VP7)
+        Next
     End Sub
 
     ' J10 to J20: an entry with two glosses, a frame with its symbols and sequence, found again by

@@ -190,25 +190,4 @@ Module Program
         Console.WriteLine("J20 dictionary database version {0}.{1}", version.GetData()(0).Major, version.GetData()(0).Minor)
     End Sub
 
-    ' The symbol tables have no adapters, so the example writes its symbols directly.
-    Sub AddSymbol(ByVal code As Integer, ByVal id As String, ByVal category As Integer, ByVal group As Integer, ByVal baseCode As Integer, ByVal baseNum As Integer, ByVal variation As Integer, ByVal fill As Integer, ByVal rotation As Integer, ByVal fills As Integer, ByVal rotations As Integer, ByVal baseName As String)
-        Dim groupCode As Integer = category * 100 + group
-        Using conn As New System.Data.SQLite.SQLiteConnection("data source=ISWA2010.dat")
-            conn.Open()
-            Run(conn, "INSERT OR IGNORE INTO category (IDCategory) VALUES (@p0)", category)
-            Run(conn, "INSERT OR IGNORE INTO symbolgroup (sg_code, sg_sym_code, sg_cat_num, sg_grp_num) VALUES (@p0, @p1, @p2, @p3)", groupCode, code, category, group)
-            Run(conn, "INSERT OR IGNORE INTO basesymbol (bs_code, bs_sym_code, bs_sg_code, bs_bas_num, bs_var_num, bs_fills, bs_rots, bs_name) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)", baseCode, code, groupCode, baseNum, variation, fills, rotations, baseName)
-            Run(conn, "INSERT INTO symbol (sym_code, sym_id, sym_fill, sym_rot, sym_bs_code, sym_sg_code, sym_png) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6)", code, id, fill, rotation, baseCode, groupCode, New Byte() {137, 80, 78, 71})
-        End Using
-    End Sub
-
-    Sub Run(ByVal conn As System.Data.SQLite.SQLiteConnection, ByVal sql As String, ByVal ParamArray values As Object())
-        Using cmd As New System.Data.SQLite.SQLiteCommand(sql, conn)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
 End Module

@@ -158,6 +158,14 @@ Public Class DictionaryTests
         Assert.AreEqual(2L, CLng(signs.Count(1, English, French)))
         Dim one = New SignsBilingualTableAdapter().GetData(1, house, English, French).Single()
         Assert.AreEqual({"house", "maison"}, {one.gloss1, one.gloss2})
+        Dim bilingual As New SignsBilingualTableAdapter()
+        Using conn As New System.Data.SQLite.SQLiteConnection(bilingual.PublicConnection.ConnectionString)
+            conn.Open()
+            Dim trans = conn.BeginTransaction()
+            bilingual.AssignConnection(conn, trans)
+            Assert.AreEqual("maison", bilingual.GetData(1, house, English, French).Single().gloss2)
+            trans.Rollback()
+        End Using
     End Sub
 
     <Test>

@@ -37,9 +37,7 @@ Namespace DictionaryDataSetTableAdapters
         Public Sub AssignConnection(conn As System.Data.SQLite.SQLiteConnection, Optional trans As System.Data.SQLite.SQLiteTransaction = Nothing)
             Me.Connection = conn
             If (trans IsNot Nothing) Then
-                Adapter.InsertCommand.Transaction = trans
-                Adapter.DeleteCommand.Transaction = trans
-                Adapter.UpdateCommand.Transaction = trans
+                Me.Transaction = trans
             End If
             Me.Adapter.AcceptChangesDuringUpdate = False
             Me.Adapter.ContinueUpdateOnError = False

@@ -33,6 +33,7 @@ Namespace DictionaryDataSetTableAdapters
         
         Public Sub AssignConnection(ByVal conn As Global.System.Data.SQLite.SQLiteConnection, Optional ByVal trans As Global.System.Data.SQLite.SQLiteTransaction = Nothing)
             Me.Connection = conn
+            Me.Transaction = trans
             Me.Adapter.AcceptChangesDuringUpdate = False
             Me.Adapter.ContinueUpdateOnError = False
         End Sub

@@ -84,6 +84,7 @@ Namespace DictionaryDataSetTableAdapters
 
         Public Sub AssignConnection(conn As Global.System.Data.SQLite.SQLiteConnection, Optional trans As System.Data.SQLite.SQLiteTransaction = Nothing)
             Connection = conn
+            Transaction = trans
             Adapter.AcceptChangesDuringUpdate = False
             Adapter.ContinueUpdateOnError = False
         End Sub

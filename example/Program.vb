@@ -42,7 +42,7 @@ Module Program
         End Using
     End Sub
 
-    ' J1 to J3: a setting saved and read back, a favourite with two symbols.
+    ' A setting saved and read back, a favourite with two symbols.
     Sub RunSettings()
         Dim settings As New SettingsTableAdapter()
         settings.Insert(1, "Language=ASL")
@@ -66,7 +66,7 @@ Module Program
         Next
     End Sub
 
-    ' J4 to J6: two groups with their items, translations in two cultures, a picture.
+    ' Two groups with their items, translations in two cultures, a picture.
     Sub RunUI()
         Dim groups As New UIGroupsTableAdapter()
         groups.Insert(1, "Menu", Guid.NewGuid().ToString("B"), Date.Now)
@@ -102,7 +102,7 @@ Module Program
         Next
     End Sub
 
-    ' J7 to J9: a few symbols of the example's own, looked up by id and by code; a classification
+    ' A few symbols of the example's own, looked up by id and by code; a classification
     ' row; the version.
     Sub RunSymbolCache()
         AddSymbol(257, "01-01-001-01-02-01", 1, 1, 256, 1, 1, 2, 1, 6, 16, "Index")
@@ -126,7 +126,7 @@ Module Program
         Console.WriteLine("J9 symbol database version {0}.{1} ({2})", v.Major, v.Minor, v.DatabaseName)
     End Sub
 
-    ' J21: a tree of three symbol ids from the symbol database; the category 1 symbol is dropped.
+    ' A tree of three symbol ids from the symbol database; the category 1 symbol is dropped.
     Sub RunSWEditor()
         AddSymbol(310, "02-09-001-01-01-01", 2, 9, 310, 1, 1, 1, 1, 6, 16, "Floor plane")
         Dim tree As New System.Windows.Forms.TreeView()
@@ -138,7 +138,7 @@ Module Program
         Next
     End Sub
 
-    ' J10 to J20: an entry with two glosses, a frame with its symbols and sequence, found again by
+    ' An entry with two glosses, a frame with its symbols and sequence, found again by
     ' one of its glosses; a sign list with a subtitle holding the entry; the version.
     Sub RunDictionary()
         Dim entry As Long

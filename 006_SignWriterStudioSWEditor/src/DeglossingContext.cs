@@ -106,27 +106,27 @@ namespace SignWriterStudio.SWEditor
         /// </summary>
         private List<DeglossResult> Degloss(List<string> SymbolList)
         {
-            SWSymbol sSSymbol;
+            SWSymbol symbol;
             List<DeglossResult> deglossResults = new List<DeglossResult>();
-            foreach (string str in SymbolList)
+            foreach (string id in SymbolList)
             {
-                sSSymbol = new SWSymbol()
+                symbol = new SWSymbol()
                 {
-                    Id = str
+                    Id = id
                 };
                 // Only category 2 symbols reach SetPlanes. That is the only branch that sets
                 // ShowFlip and ShowVP3VP7, so those values always come from the current symbol.
-                if (sSSymbol.IsValid && sSSymbol.Category == 2) {
+                if (symbol.IsValid && symbol.Category == 2) {
                     DeglossResult deglossResult = new DeglossResult()
                     {
-                        Code = sSSymbol.Code,
-                        BS_Code = sSSymbol.BaseGroup,
-                        ID = sSSymbol.Id,
-                        UseArrowChooser = DeglossChoosers.UseArrowChooser(sSSymbol)
+                        Code = symbol.Code,
+                        BS_Code = symbol.BaseGroup,
+                        ID = symbol.Id,
+                        UseArrowChooser = DeglossChoosers.UseArrowChooser(symbol)
                     };
                     // This must run before the copies below. The Show* properties still hold the
                     // previous symbol's values until SetPlanes overwrites them.
-                    this.SetPlanes(sSSymbol.Code);
+                    this.SetPlanes(symbol.Code);
                     deglossResult.ShowWallPlane = this.ShowWP;
                     deglossResult.ShowWallPlaneImage = this.ShowWPI;
                     deglossResult.ShowFloorPlane = this.ShowFP;
@@ -163,8 +163,7 @@ namespace SignWriterStudio.SWEditor
         {
 
             var SymbolList = new List<string>();
-            var Nodes = TV.Nodes;
-            this.GetNodeSymbolList(Nodes, SymbolList);
+            this.GetNodeSymbolList(TV.Nodes, SymbolList);
             return SymbolList;
         }
 
@@ -173,16 +172,16 @@ namespace SignWriterStudio.SWEditor
         /// 8, -8, 16 or -16. For example, fills 4 with rotations -8 qualifies, but fills 5 does
         /// not.
         /// </summary>
-        private static bool UseArrowChooser(SWSymbol SSS)
+        private static bool UseArrowChooser(SWSymbol symbol)
         {
-            int fills = SSS.Fills();
-            int rotations = SSS.Rotations();
-            int category = SSS.Category;
+            int fills = symbol.Fills();
+            int rotations = symbol.Rotations();
+            int category = symbol.Category;
             if (category == 2 && (fills == 3 || fills == 4 || fills == 6) && (rotations == 8 || rotations == -8 || rotations == 16 || rotations == -16))
             {
                 // Even when fills and rotations qualify, group 2 symbols 3, 6, 9, 10 and 11 are
                 // excluded.
-                if (SSS.Group == 2 && (SSS.Symbol == 3 || SSS.Symbol == 6 || SSS.Symbol == 9 || SSS.Symbol == 10 || SSS.Symbol == 11))
+                if (symbol.Group == 2 && (symbol.Symbol == 3 || symbol.Symbol == 6 || symbol.Symbol == 9 || symbol.Symbol == 10 || symbol.Symbol == 11))
                 {
                     return false;
                 }
@@ -197,18 +196,18 @@ namespace SignWriterStudio.SWEditor
         /// </summary>
         private void SetPlanes(int code)
         {
-            var sSSymbol = new SWSymbol()
+            var symbol = new SWSymbol()
             {
                 Code = code
             };
-            int rotations = sSSymbol.Rotations();
-            var category = sSSymbol.Category;
-            int num = sSSymbol.Group;
+            int rotations = symbol.Rotations();
+            var category = symbol.Category;
+            int group = symbol.Group;
             switch (category)
             {
                 case 2:
                     {
-                        switch (num)
+                        switch (group)
                         {
                             case 1:
                             case 2:
@@ -224,12 +223,12 @@ namespace SignWriterStudio.SWEditor
                             case 3:
                             case 5:
                                 {
-                                    // The num == 3 test is needed because case 5 shares this
+                                    // The group == 3 test is needed because case 5 shares this
                                     // block. Since && binds tighter than ||, the test reads as
                                     // (symbol 7 with variation 2 or 3) or (symbol 8 with variation
                                     // 4). Those symbols get the wall plane and its image but no
                                     // floor plane.
-                                    if (num == 3 && (sSSymbol.Symbol == 7 && (sSSymbol.Variation == 2 || sSSymbol.Variation == 3) || sSSymbol.Symbol == 8 && sSSymbol.Variation == 4))
+                                    if (group == 3 && (symbol.Symbol == 7 && (symbol.Variation == 2 || symbol.Variation == 3) || symbol.Symbol == 8 && symbol.Variation == 4))
                                     {
                                         this.ShowWallPlane(true, true);
                                         this.ShowFloorPlane(false, false);

@@ -69,11 +69,12 @@ Public Class DictionaryTests
         Dim symbols As New SignSymbolsTableAdapter()
         symbols.InsertQuery(7, 256, 10, 20, 1, 0, 0, 0, 1)
         symbols.InsertQuery(7, 512, 30, 40, 2, 1, 0, 0, 1)
-        symbols.InsertQuery(8, 768, 0, 0, 1, 0, 0, 0, 1)
+        symbols.InsertQuery(8, 768, 0, 0, 1, 0, 0, 0, 1.5)
         Dim table = symbols.GetDataByIDFrame(7)
         Assert.AreEqual({256, 512}, table.Select(Function(s) s.code).ToArray())
         Dim id = symbols.GetID(7, 30, 40, 2, 1, 0, 0, 1, 512)
         Assert.AreEqual(table.Single(Function(s) s.code = 512).IDSignSymbols, CLng(id))
+        Assert.AreEqual(symbols.GetDataByIDFrame(8).Single().IDSignSymbols, CLng(symbols.GetID(8, 0, 0, 1, 0, 0, 0, 1.5, 768)))
         Assert.AreEqual(2, symbols.DeletebyIDFrame(7))
         Assert.AreEqual(1, symbols.GetData().Count)
     End Sub

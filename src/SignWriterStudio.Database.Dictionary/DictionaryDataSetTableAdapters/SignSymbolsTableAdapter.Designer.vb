@@ -695,8 +695,8 @@ Namespace DictionaryDataSetTableAdapters
             Me._commandCollection(3).Parameters.Add(param)
             param = New SQLiteParameter()
             param.ParameterName = "@size"
-            param.DbType = System.Data.DbType.Int32
-            param.DbType = System.Data.DbType.Int32
+            param.DbType = System.Data.DbType.Double
+            param.DbType = System.Data.DbType.Double
             param.Size = 4
             param.SourceColumn = "size"
             Me._commandCollection(3).Parameters.Add(param)
@@ -1183,7 +1183,7 @@ Namespace DictionaryDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")> _
-        Public Overloads Overridable Function GetID(ByVal IDFrame As Global.System.Nullable(Of Long), ByVal x As Global.System.Nullable(Of Integer), ByVal y As Global.System.Nullable(Of Integer), ByVal z As Global.System.Nullable(Of Integer), ByVal hand As Global.System.Nullable(Of Integer), ByVal handcolor As Global.System.Nullable(Of Integer), ByVal palmcolor As Global.System.Nullable(Of Integer), ByVal size As Global.System.Nullable(Of Integer), ByVal code As Global.System.Nullable(Of Integer)) As Object
+        Public Overloads Overridable Function GetID(ByVal IDFrame As Global.System.Nullable(Of Long), ByVal x As Global.System.Nullable(Of Integer), ByVal y As Global.System.Nullable(Of Integer), ByVal z As Global.System.Nullable(Of Integer), ByVal hand As Global.System.Nullable(Of Integer), ByVal handcolor As Global.System.Nullable(Of Integer), ByVal palmcolor As Global.System.Nullable(Of Integer), ByVal size As Global.System.Nullable(Of Double), ByVal code As Global.System.Nullable(Of Integer)) As Object
             Dim command As SQLiteCommand = Me.CommandCollection(3)
             If (IDFrame.HasValue = True) Then
                 command.Parameters(0).Value = CType(IDFrame.Value, Long)
@@ -1221,7 +1221,7 @@ Namespace DictionaryDataSetTableAdapters
                 command.Parameters(6).Value = Global.System.DBNull.Value
             End If
             If (size.HasValue = True) Then
-                command.Parameters(7).Value = CType(size.Value, Integer)
+                command.Parameters(7).Value = CType(size.Value, Double)
             Else
                 command.Parameters(7).Value = Global.System.DBNull.Value
             End If
